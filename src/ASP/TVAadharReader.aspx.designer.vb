@@ -9,6 +9,7 @@ Namespace ASP
 <Global.System.Runtime.CompilerServices.CompilerGlobalScopeAttribute()> _
 Public Class tv_tvaadharreader_aspx
     Inherits Global.TV_TVAadharReader
+    Implements System.Web.SessionState.IRequiresSessionState
 
     Private Shared __initialized As Boolean
 
