@@ -18,6 +18,9 @@ http {
     access_log off;
     client_body_temp_path $run/body;
     fastcgi_temp_path $run/fastcgi;
+    proxy_temp_path $run/proxy;
+    scgi_temp_path $run/scgi;
+    uwsgi_temp_path $run/uwsgi;
     server {
         listen 127.0.0.1:$PORT;
         root $PWD/src;
