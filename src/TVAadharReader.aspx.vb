@@ -9,7 +9,8 @@ Partial Class TV_TVAadharReader
     End Sub
 
     Protected Sub btnRead_ServerClick(sender As Object, e As System.EventArgs) Handles btnRead.ServerClick
-        If AadharData.InnerText.Length > 0 Then
+        ' The scan is posted in hdnData; one shorter than "<?xml" is not read.
+        If hdnData.Value.Length >= 5 Then
             Dim _QrString As String = Nothing
             ' The posted value carries "@" where the XML had "<", so "<" must be put back before
             ' parsing.
@@ -55,8 +56,10 @@ Partial Class TV_TVAadharReader
                     End Select
                     Dim _Address As String = CheckNothing(node.Attributes("a"))
                     ' Parts 0 to 6 go in order to lblHouse, lblLM, lblLOC, lblSubDistrict,
-                    ' lblDistrict, lblState and lblPC; any later parts are not shown.
+                    ' lblDistrict, lblState and lblPC; missing parts show empty and any later
+                    ' parts are not shown.
                     Dim _AddressSplit As String() = _Address.Split(","c)
+                    If _AddressSplit.Length < 7 Then ReDim Preserve _AddressSplit(6)
                     lblHouse.InnerText = CheckNothing(_AddressSplit(0))
                     lblLM.InnerText = CheckNothing(_AddressSplit(1))
                     lblLOC.InnerText = CheckNothing(_AddressSplit(2))

@@ -64,6 +64,10 @@ Public Class TVAadharReaderTests
         Assert.Equal("Maharashtra", Label(page, "lblState"))
         Assert.Equal("411038", Label(page, "lblPC"))
         Assert.Equal("01/02/1990", Label(page, "lblDOB"))
+
+        page = Await PostScan("<QDA u=""xxxxxxxx1234"" n=""Asha Rao"" g=""F"" a=""12,Main Road,Pune"" d=""01-02-1990""/>")
+        Assert.Equal("Pune", Label(page, "lblLOC"))
+        Assert.Equal("", Label(page, "lblPC"))
     End Function
 
     <Fact>
