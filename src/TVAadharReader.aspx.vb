@@ -15,9 +15,7 @@ Partial Class TV_TVAadharReader
             ' The posted value carries "@" where the XML had "<", so "<" must be put back before
             ' parsing.
             _QrString = hdnData.Value.Replace("@", "<")
-            _QrString = _QrString.Replace("@", "<")
 
-            Dim dp As New XmlDocument
             Dim str1 As String = CStr(_QrString)
             Dim f1 As Integer
             Dim f2 As Integer
