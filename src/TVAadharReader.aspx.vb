@@ -11,32 +11,26 @@ Partial Class TV_TVAadharReader
     Protected Sub btnRead_ServerClick(sender As Object, e As System.EventArgs) Handles btnRead.ServerClick
         ' The scan is posted in hdnData; one shorter than "<?xml" is not read.
         If hdnData.Value.Length >= 5 Then
-            Dim _QrString As String = Nothing
             ' The posted value carries "@" where the XML had "<", so "<" must be put back before
             ' parsing.
-            _QrString = hdnData.Value.Replace("@", "<")
+            Dim _QrString As String = hdnData.Value.Replace("@", "<")
 
-            Dim str1 As String = CStr(_QrString)
-            Dim f1 As Integer
-            Dim f2 As Integer
             ' Text before the XML declaration is cut off, e.g. "ab<?xml..." keeps everything from
             ' index 2; without a declaration the string is parsed whole.
-            If CStr(str1.Substring(0, 5)) <> "<?xml" And str1.IndexOf("<?xml") >= 0 Then
-                f1 = str1.IndexOf("<?xml")
-                f2 = str1.Length
-                str1 = str1.Substring(f1, f2 - f1)
+            If _QrString.Substring(0, 5) <> "<?xml" And _QrString.IndexOf("<?xml") >= 0 Then
+                _QrString = _QrString.Substring(_QrString.IndexOf("<?xml"))
             End If
 
-            Dim xElement As XElement = XElement.Parse(str1)
-            Dim xmlDoc As New System.Xml.XmlDocument
+            XElement.Parse(_QrString)
+            Dim xmlDoc As New XmlDocument
             ' With no resolver, LoadXml does not fetch external DTDs or entities.
             xmlDoc.XmlResolver = Nothing
-            xmlDoc.LoadXml(str1)
+            xmlDoc.LoadXml(_QrString)
 
             ' This matches "<QDA" anywhere in the text, in any case. That format uses one-letter
             ' attributes and a single comma-separated address; any other root is read as
             ' PrintLetterBarcodeData.
-            If str1.ToUpper().IndexOf("<QDA") >= 0 Then
+            If _QrString.ToUpper().IndexOf("<QDA") >= 0 Then
                 For Each node As XmlNode In xmlDoc.SelectNodes("/QDA")
                     lblUID.InnerText = CheckNothing(node.Attributes("u"))
                     lblName.InnerText = CheckNothing(node.Attributes("n"))
